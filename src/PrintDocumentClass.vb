@@ -62,7 +62,7 @@ Public Class PrintDocumentClass
         End While
 
         ' If more lines exist, print another page.
-        If line IsNot Nothing Then
+        If streamToPrint.Peek() <> -1 Then
             ev.HasMorePages = True
         Else
             ev.HasMorePages = False

@@ -47,6 +47,15 @@ Public Class PrintDocumentClassTests
     End Sub
 
     <Fact>
+    Public Sub AFileThatFillsItsLastPagePrintsNoBlankPage()
+        Dim perPage = LinesPerPage(Print(Lines(150)), Lines(150))
+        Assert.Equal(1, Print(Lines(perPage)).Count)
+        Dim pages = Print(Lines(perPage + 1))
+        Assert.Equal(2, pages.Count)
+        Assert.Equal({"Line " & (perPage + 1)}, pages(1))
+    End Sub
+
+    <Fact>
     Public Sub AMissingFileShowsTheMessageAndReturns()
         Dim shown As Boolean = False
         Dim closer As New Timer With {.Interval = 200}
