@@ -27,17 +27,12 @@ Public Class PrintDocumentClassTests
                     Function(c) c.Groups(1).Value))).ToList()).ToList()
     End Function
 
-    ' Under Mono a page's last lines fall below the paper's edge, so the lines per page are read from
-    ' the first line of page 2.
-    Private Shared Function LinesPerPage(ByVal pages As List(Of List(Of String)), ByVal fileLines As List(Of String)) As Integer
-        Return fileLines.IndexOf(pages(1)(0))
-    End Function
-
     <Fact>
     Public Sub PrintsTheFilePageAfterPage()
         Dim fileLines = Lines(150)
         Dim pages = Print(fileLines)
-        Dim perPage = LinesPerPage(pages, fileLines)
+        ' Under Mono a page's last lines fall below the paper's edge: the lines per page are read from page 2.
+        Dim perPage = fileLines.IndexOf(pages(1)(0))
         Assert.Equal((fileLines.Count + perPage - 1) \ perPage, pages.Count)
         For p = 0 To pages.Count - 1
             Assert.NotEmpty(pages(p))
@@ -48,7 +43,7 @@ Public Class PrintDocumentClassTests
 
     <Fact>
     Public Sub AFileThatFillsItsLastPagePrintsNoBlankPage()
-        Dim perPage = LinesPerPage(Print(Lines(150)), Lines(150))
+        Dim perPage = Lines(150).IndexOf(Print(Lines(150))(1)(0))
         Assert.Equal(1, Print(Lines(perPage)).Count)
         Dim pages = Print(Lines(perPage + 1))
         Assert.Equal(2, pages.Count)
